@@ -11,7 +11,7 @@ extern char **environ;
 intptr_t ShellExecuteA(void *hwnd, const char *operation, const char *file, const char *parameters,
                        const char *directory, int show)
 {
-    pid_t child, opener;
+    pid_t child;
     int status;
     char *argv[] = { "xdg-open", (char *)file, NULL };
 
@@ -20,7 +20,7 @@ intptr_t ShellExecuteA(void *hwnd, const char *operation, const char *file, cons
     /* A child starts the opener and exits at once, so the opener is nobody's to wait for. */
     child = fork();
     if (child == 0)
-        _exit(posix_spawnp(&opener, "xdg-open", NULL, NULL, argv, environ) == 0 ? 0 : 1);
+        _exit(posix_spawnp(NULL, "xdg-open", NULL, NULL, argv, environ) == 0 ? 0 : 1);
     if (child < 0 || waitpid(child, &status, 0) != child || !WIFEXITED(status) || WEXITSTATUS(status) != 0)
         return 2;
     return 42;
