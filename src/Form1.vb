@@ -2,18 +2,17 @@ Public Class Form1
 
     Private Sub btnCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCode.Click
 
-        Dim myObject As String = txtObject.Text
         txtImport.Text = "import fl.transitions.Tween;" & vbNewLine & "import fl.transitions.easing.*;" & vbNewLine & "import fl.transitions.TweenEvent;"
         txtVariables.Text = "var " & txtName.Text & ":Tween;"
         ' The property goes in quotes because Tween takes its name as a string, while start, end
         ' and duration are pasted raw. The final true makes duration count seconds, not frames.
         ' For example, t, box, x, Regular.easeIn, 0, 100 and 1 give t = new
         ' Tween(box,"x",Regular.easeIn,0,100,1,true);
-        txtTweenCode.Text = "" & txtName.Text & " = new Tween(" & txtObject.Text & ",""" & cboAtt.Text & """," & cboFx.Text & "," & txtStart.Text & "," & txtEnd.Text & "," & txtSeconds.Text & ",true);"
+        txtTweenCode.Text = txtName.Text & " = new Tween(" & txtObject.Text & ",""" & cboAtt.Text & """," & cboFx.Text & "," & txtStart.Text & "," & txtEnd.Text & "," & txtSeconds.Text & ",true);"
         ' The handler is named after the tween plus "End", and it removes its own listener once
         ' motion finishes.
-        txtCompletefunction.Text = "" & txtName.Text & ".addEventListener(TweenEvent.MOTION_FINISH," & txtName.Text & "End);" & vbNewLine & "function " & txtName.Text & "End(event:Event):void{" & vbNewLine & _
-        "" & txtName.Text & ".removeEventListener(TweenEvent.MOTION_FINISH," & txtName.Text & "End);" & vbNewLine & _
+        txtCompletefunction.Text = txtName.Text & ".addEventListener(TweenEvent.MOTION_FINISH," & txtName.Text & "End);" & vbNewLine & "function " & txtName.Text & "End(event:Event):void{" & vbNewLine & _
+        txtName.Text & ".removeEventListener(TweenEvent.MOTION_FINISH," & txtName.Text & "End);" & vbNewLine & _
         "////////////do something" & vbNewLine & _
         "}"
 
