@@ -51,11 +51,9 @@ Public Class Form1
      ByVal nShowCmd As Integer) As IntPtr
 
     Private Sub OpenFile(ByVal sURL As String)
-        Dim lpResult As IntPtr
         If sURL = "" Then Exit Sub
-        ' lpResult is still zero here, so no owner window is passed. The value 1 shows the window
-        ' normally.
-        lpResult = ShellExecute(lpResult, "open", sURL, "", "", 1)
+        ' No owner window is passed. The value 1 shows the window normally.
+        ShellExecute(IntPtr.Zero, "open", sURL, "", "", 1)
     End Sub
 
 End Class
